@@ -10,7 +10,7 @@ Public Class frmRegister
             Me.Height = 462
             Dim res As String = ""
             res = res & vbNewLine & "Default_Yield" & My.Settings.Default_Yield
-            res = res & vbNewLine & "Default_Yield=" & My.Settings.Default_Term
+            res = res & vbNewLine & "Default_Term=" & My.Settings.Default_Term
             res = res & vbNewLine & "default_CapitalCost=" & My.Settings.Default_CapitalCost
             res = res & vbNewLine & "Default_DepositType=" & My.Settings.Default_DepositType
             res = res & vbNewLine & "Default_DepositValue=" & My.Settings.Default_DepositValue
