@@ -14,7 +14,7 @@ Module MainModule
         Dim url As String = My.Settings.WebSite & page & "?code=" & My.Settings.SecurityCode
         Try
             Process.Start(url)
-        Catch ex As Exception
+        Catch
             MessageBox.Show("Please open " & url & " in your web browser", page, MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub

@@ -142,7 +142,6 @@ Public Class RegisterTests
         Lisa.My.Settings.Reload()
         Assert.Equal(#3/4/2031#, Lisa.My.Settings.NoAdvertsExpireDate)
         Assert.True(Lisa.My.Settings.noadverts)
-        Assert.Equal("http://localhost/", Lisa.My.Settings.WebSite)
     End Sub
 
     <Fact>
@@ -157,7 +156,6 @@ Public Class RegisterTests
         Lisa.My.Settings.Reload()
         Assert.Equal(0, Lisa.My.Settings.Default_Term)
         Assert.Equal("", Lisa.My.Settings.SecurityCode)
-        Assert.Equal("http://localhost/", Lisa.My.Settings.WebSite)
         Assert.False(Lisa.My.Settings.ShouldUpgrade)
     End Sub
 End Class

@@ -1,4 +1,4 @@
-' The project's settings, in the form Visual Studio generates from My Project\Settings.settings.
+' The project's settings, in the form Visual Studio generates.
 Namespace My
 
     <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
