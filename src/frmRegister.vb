@@ -1,7 +1,7 @@
 Option Compare Text
 Public Class frmRegister
     Private f As FrmCalc
-    Private Sub frmUpgrade_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub frmRegister_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles MyBase.Load
         lblInfo.Text = Replace(lblInfo.Text, "<product>", _
             System.Reflection.Assembly.GetExecutingAssembly.GetName.Name, Compare:=CompareMethod.Text)
